@@ -189,7 +189,7 @@ Partial Public Class EMR_EyeExamination
             If v <> "" Then html.AppendFormat("<tr><td>{0}</td><td>{1}</td></tr>", Findings(i, 1), Server.HtmlEncode(v))
         Next
         divPrevData.InnerHtml = html.Append("</table>").ToString()
-        btnLoad.Style.Remove("display")
+        btnLoad.Attributes("style") = btnLoad.Attributes("style").Replace("display:none;", "")
     End Sub
 
     Private Shared Function ValueOf(ByVal c As Object) As String

@@ -1,0 +1,21 @@
+Public Class PreviousTests
+    <Fact>
+    Public Sub ASecondVisitShowsTheFirstVisitsExaminationAndAFirstVisitShowsNone()
+        Dim patient = "T" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim first = Site.Url(patient, "V1")
+        Dim changes As New Dictionary(Of String, String) From {{"ddlcovertestR", "Esophoria"}, {"ddlPgduration", "2"}}
+        Site.Save(first, Site.Open(first), changes)
+        Assert.DoesNotMatch("id=""btnLoad""[^>]*display:none", Site.Open(Site.Url(patient, "V2")))
+        Dim html = Site.Open(Site.Url(patient, "V2"))
+        Assert.Matches("<input [^>]*id=""btnLoad""", html)
+        Dim previous = Regex.Match(html, "<div id=""divPrevData""[^>]*>(.*?)</div>", RegexOptions.Singleline).Groups(1).Value
+        Assert.Contains("V1", previous)
+        Assert.Matches("Cover test R</td><td>Esophoria", previous)
+        Assert.Matches("Dilation duration unit</td><td>Day\(s\)", previous)
+        Assert.DoesNotContain("Cover test L", previous)
+        Assert.Equal(Site.Fields(Site.Open(first))("hidEyeCode"), Site.Fields(html)("hdnPrevEyecode"))
+        Dim fresh = Site.Open(Site.Url("T" & Guid.NewGuid().ToString("N").Substring(0, 12), "V1"))
+        Assert.Matches("id=""btnLoad""[^>]*display:none", fresh)
+        Assert.Equal("", Site.Fields(fresh)("hdnPrevEyecode"))
+    End Sub
+End Class
