@@ -1,11 +1,7 @@
 Public Class PageTests
-    Private Shared Function NewPatient() As String
-        Return "T" & Guid.NewGuid().ToString("N").Substring(0, 12)
-    End Function
-
     <Fact>
     Public Sub OpeningAVisitShowsTheFormWithItsVisionListsFilled()
-        Dim html = Site.Open(Site.Url(NewPatient(), "V1"))
+        Dim html = Site.Open(Site.Url(Site.NewPatient(), "V1"))
         Assert.Contains("<form", html)
         Dim form = Site.Fields(html)
         Assert.Equal("V1", form("hdnkeyvalue"))

@@ -1,7 +1,7 @@
 Public Class PreviousTests
     <Fact>
     Public Sub ASecondVisitShowsTheFirstVisitsExaminationAndAFirstVisitShowsNone()
-        Dim patient = "T" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim patient = Site.NewPatient()
         Dim first = Site.Url(patient, "V1")
         Dim changes As New Dictionary(Of String, String) From {{"ddlcovertestR", "Esophoria"}, {"ddlPgduration", "2"}}
         Site.Save(first, Site.Open(first), changes)
@@ -14,7 +14,7 @@ Public Class PreviousTests
         Assert.Matches("Dilation duration unit</td><td>Day\(s\)", previous)
         Assert.DoesNotContain("Cover test L", previous)
         Assert.Equal(Site.Fields(Site.Open(first))("hidEyeCode"), Site.Fields(html)("hdnPrevEyecode"))
-        Dim fresh = Site.Open(Site.Url("T" & Guid.NewGuid().ToString("N").Substring(0, 12), "V1"))
+        Dim fresh = Site.Open(Site.Url(Site.NewPatient(), "V1"))
         Assert.Matches("id=""btnLoad""[^>]*display:none", fresh)
         Assert.Equal("", Site.Fields(fresh)("hdnPrevEyecode"))
     End Sub

@@ -1,8 +1,4 @@
 Public Class SaveTests
-    Private Shared Function NewPatient() As String
-        Return "T" & Guid.NewGuid().ToString("N").Substring(0, 12)
-    End Function
-
     Private Shared Function Changes(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
         Dim result As New Dictionary(Of String, String)
         For i = 0 To pairs.Length - 1 Step 2 : result(pairs(i)) = pairs(i + 1) : Next
@@ -11,7 +7,7 @@ Public Class SaveTests
 
     <Fact>
     Public Sub ASavedExaminationComesBackWhenItsVisitIsOpenedAgain()
-        Dim url = Site.Url(NewPatient(), "V1")
+        Dim url = Site.Url(Site.NewPatient(), "V1")
         Dim saved = Site.Save(url, Site.Open(url), Changes("ddlcovertestR", "Esophoria", "txtaxispowerR", "90",
                                                          "hdntxtsphPowerR", "-1.25", "txtadvice", "Review in 3 months", "ddlvisionpowerR", "6/9"))
         Assert.Contains("alert('Eye examination saved.')", saved)
@@ -28,7 +24,7 @@ Public Class SaveTests
 
     <Fact>
     Public Sub ASecondSaveUpdatesTheVisitsExaminationOnlyWhenTheFormChanged()
-        Dim url = Site.Url(NewPatient(), "V1")
+        Dim url = Site.Url(Site.NewPatient(), "V1")
         Dim first = Site.Save(url, Site.Open(url), Changes("txtservice", "Refraction"))
         Dim unchanged = Site.Save(url, first, Changes("txtservice", "Not saved", "hdnChanged", ""))
         Assert.Equal("Refraction", Site.Fields(Site.Open(url))("txtservice"))

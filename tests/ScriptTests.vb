@@ -2,7 +2,7 @@ Public Class ScriptTests
     <Fact>
     Public Sub FindingsAreTypedChosenAndSavedWithAltS()
         Using browser As New Browser()
-            browser.Open(Site.Url("T" & Guid.NewGuid().ToString("N").Substring(0, 12), "V1"))
+            browser.Open(Site.Url(Site.NewPatient(), "V1"))
             browser.WaitFor("document.getElementById('txtsphPowerR').options.length > 0")
             Assert.Equal(",-20.00,-19.75", browser.Run("[].slice.call(document.getElementById('txtRetinoRV').options, 0, 3).map(function (o) { return o.value; })"))
             Assert.Equal("82,-10.00,+10.00", browser.Run("(function (s) { return [s.length, s[1].value, s[s.length - 1].value]; })(document.getElementById('txtcylpowerR').options)"))
@@ -30,7 +30,7 @@ Public Class ScriptTests
 
     <Fact>
     Public Sub ViewPreviousShowsAndHidesThePreviousExamination()
-        Dim patient = "T" & Guid.NewGuid().ToString("N").Substring(0, 12)
+        Dim patient = Site.NewPatient()
         Dim first = Site.Url(patient, "V1")
         Site.Save(first, Site.Open(first), New Dictionary(Of String, String) From {{"ddlcovertestR", "Esophoria"}})
         Using browser As New Browser()

@@ -2,6 +2,11 @@
 Public Class Site
     Public Shared ReadOnly Root As String = "http://127.0.0.1:" & If(Environment.GetEnvironmentVariable("PORT"), "8080")
 
+    ' A patient no test has seen yet.
+    Public Shared Function NewPatient() As String
+        Return "T" & Guid.NewGuid().ToString("N").Substring(0, 12)
+    End Function
+
     Public Shared Function Url(ByVal regNo As String, ByVal visitNo As String) As String
         Return Root & "/EMR/EyeExamination.aspx?OPIP=OP&RegNo=" & regNo & "&VisitNo=" & visitNo
     End Function
