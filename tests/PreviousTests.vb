@@ -5,8 +5,8 @@ Public Class PreviousTests
         Dim first = Site.Url(patient, "V1")
         Dim changes As New Dictionary(Of String, String) From {{"ddlcovertestR", "Esophoria"}, {"ddlPgduration", "2"}}
         Site.Save(first, Site.Open(first), changes)
-        Assert.DoesNotMatch("id=""btnLoad""[^>]*display:none", Site.Open(Site.Url(patient, "V2")))
         Dim html = Site.Open(Site.Url(patient, "V2"))
+        Assert.DoesNotMatch("id=""btnLoad""[^>]*display:none", html)
         Assert.Matches("<input [^>]*id=""btnLoad""", html)
         Dim previous = Regex.Match(html, "<div id=""divPrevData""[^>]*>(.*?)</div>", RegexOptions.Singleline).Groups(1).Value
         Assert.Contains("V1", previous)
