@@ -41,5 +41,5 @@ CONF
 [ -f $run/nginx.pid ] && nginx -c $run/nginx.conf -s stop 2>/dev/null && sleep 1
 nginx -c $run/nginx.conf </dev/null >>$run/nginx.log 2>&1
 url="http://127.0.0.1:$PORT/EMR/EyeExamination.aspx?OPIP=OP&RegNo=R1&VisitNo=V1"
-for i in $(seq 60); do curl -sf -o /dev/null "$url" && break; sleep 2; done
+for i in $(seq 60); do curl -sf -o /dev/null "$url" && break; [ $i -lt 60 ] || { echo "no answer from $url: see $run" >&2; exit 1; }; sleep 2; done
 echo "$url"

@@ -18,4 +18,18 @@ Public Class PreviousTests
         Assert.Matches("id=""btnLoad""[^>]*display:none", fresh)
         Assert.Equal("", Site.Fields(fresh)("hdnPrevEyecode"))
     End Sub
+
+    <Fact>
+    Public Sub EditingAnEarlierVisitLeavesWhichVisitIsPrevious()
+        Dim patient = Site.NewPatient()
+        Dim codes As New Dictionary(Of String, String)
+        For Each visit In {"V1", "V2", "V3"}
+            Dim url = Site.Url(patient, visit)
+            codes(visit) = Site.Fields(Site.Save(url, Site.Open(url), New Dictionary(Of String, String)))("hidEyeCode")
+        Next
+        Dim first = Site.Url(patient, "V1")
+        Site.Save(first, Site.Open(first), New Dictionary(Of String, String) From {{"txtservice", "Corrected"}, {"hdnChanged", "1"}})
+        Assert.Equal(codes("V2"), Site.Fields(Site.Open(Site.Url(patient, "V3")))("hdnPrevEyecode"))
+        Assert.Equal("", Site.Fields(Site.Open(first))("hdnPrevEyecode"))
+    End Sub
 End Class
