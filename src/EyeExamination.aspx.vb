@@ -153,7 +153,7 @@ Partial Public Class EMR_EyeExamination
             hidEyeCode.Value = saved.Rows(0)("eyecode").ToString()
             hidMode.Value = "Edit"
         End If
-        Dim previous = Query("SELECT * FROM eyeexamination WHERE regno = @p0 AND visitno <> @p1 AND eyecode < @p2 ORDER BY eyecode DESC LIMIT 1", Request("RegNo"), hdnkeyvalue.Value,
+        Dim previous = Query("SELECT * FROM eyeexamination WHERE regno = @p0 AND eyecode < @p1 ORDER BY eyecode DESC LIMIT 1", Request("RegNo"),
                              If(saved.Rows.Count > 0, saved.Rows(0)("eyecode"), Integer.MaxValue))
         If previous.Rows.Count > 0 Then ShowPrevious(previous.Rows(0))
     End Sub

@@ -3,8 +3,7 @@ Public Class PreviousTests
     Public Sub ASecondVisitShowsTheFirstVisitsExaminationAndAFirstVisitShowsNone()
         Dim patient = Site.NewPatient()
         Dim first = Site.Url(patient, "V1")
-        Dim changes As New Dictionary(Of String, String) From {{"ddlcovertestR", "Esophoria"}, {"ddlPgduration", "2"}}
-        Site.Save(first, Site.Open(first), changes)
+        Site.Save(first, Site.Open(first), Site.Changes("ddlcovertestR", "Esophoria", "ddlPgduration", "2"))
         Dim html = Site.Open(Site.Url(patient, "V2"))
         Assert.DoesNotMatch("id=""btnLoad""[^>]*display:none", html)
         Assert.Matches("<input [^>]*id=""btnLoad""", html)
@@ -25,10 +24,10 @@ Public Class PreviousTests
         Dim codes As New Dictionary(Of String, String)
         For Each visit In {"V1", "V2", "V3"}
             Dim url = Site.Url(patient, visit)
-            codes(visit) = Site.Fields(Site.Save(url, Site.Open(url), New Dictionary(Of String, String)))("hidEyeCode")
+            codes(visit) = Site.Fields(Site.Save(url, Site.Open(url), Site.Changes()))("hidEyeCode")
         Next
         Dim first = Site.Url(patient, "V1")
-        Site.Save(first, Site.Open(first), New Dictionary(Of String, String) From {{"txtservice", "Corrected"}, {"hdnChanged", "1"}})
+        Site.Save(first, Site.Open(first), Site.Changes("txtservice", "Corrected", "hdnChanged", "1"))
         Assert.Equal(codes("V2"), Site.Fields(Site.Open(Site.Url(patient, "V3")))("hdnPrevEyecode"))
         Assert.Equal("", Site.Fields(Site.Open(first))("hdnPrevEyecode"))
     End Sub

@@ -1,14 +1,8 @@
 Public Class SaveTests
-    Private Shared Function Changes(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
-        Dim result As New Dictionary(Of String, String)
-        For i = 0 To pairs.Length - 1 Step 2 : result(pairs(i)) = pairs(i + 1) : Next
-        Return result
-    End Function
-
     <Fact>
     Public Sub ASavedExaminationComesBackWhenItsVisitIsOpenedAgain()
         Dim url = Site.Url(Site.NewPatient(), "V1")
-        Dim saved = Site.Save(url, Site.Open(url), Changes("ddlcovertestR", "Esophoria", "txtaxispowerR", "90",
+        Dim saved = Site.Save(url, Site.Open(url), Site.Changes("ddlcovertestR", "Esophoria", "txtaxispowerR", "90",
                                                          "hdntxtsphPowerR", "-1.25", "txtadvice", "Review in 3 months", "ddlvisionpowerR", "6/9"))
         Assert.Contains("alert('Eye examination saved.')", saved)
         Assert.Equal("Edit", Site.Fields(saved)("hidMode"))
@@ -25,10 +19,10 @@ Public Class SaveTests
     <Fact>
     Public Sub ASecondSaveUpdatesTheVisitsExaminationOnlyWhenTheFormChanged()
         Dim url = Site.Url(Site.NewPatient(), "V1")
-        Dim first = Site.Save(url, Site.Open(url), Changes("txtservice", "Refraction"))
-        Dim unchanged = Site.Save(url, first, Changes("txtservice", "Not saved", "hdnChanged", ""))
+        Dim first = Site.Save(url, Site.Open(url), Site.Changes("txtservice", "Refraction"))
+        Dim unchanged = Site.Save(url, first, Site.Changes("txtservice", "Not saved", "hdnChanged", ""))
         Assert.Equal("Refraction", Site.Fields(Site.Open(url))("txtservice"))
-        Dim second = Site.Save(url, unchanged, Changes("txtservice", "Glasses", "hdnChanged", "1"))
+        Dim second = Site.Save(url, unchanged, Site.Changes("txtservice", "Glasses", "hdnChanged", "1"))
         Assert.Equal("", Site.Fields(second)("hdnChanged"))
         Dim form = Site.Fields(Site.Open(url))
         Assert.Equal("Glasses", form("txtservice"))

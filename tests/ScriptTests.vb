@@ -32,7 +32,7 @@ Public Class ScriptTests
     Public Sub ViewPreviousShowsAndHidesThePreviousExamination()
         Dim patient = Site.NewPatient()
         Dim first = Site.Url(patient, "V1")
-        Site.Save(first, Site.Open(first), New Dictionary(Of String, String) From {{"ddlcovertestR", "Esophoria"}})
+        Site.Save(first, Site.Open(first), Site.Changes("ddlcovertestR", "Esophoria"))
         Using browser As New Browser()
             browser.Open(Site.Url(patient, "V2"))
             Dim shown = "getComputedStyle(document.getElementById('divPrevData')).display != 'none'"

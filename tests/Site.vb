@@ -37,6 +37,13 @@ Public Class Site
         Return form
     End Function
 
+    ' The changes to post: field name, value, field name, value, ...
+    Public Shared Function Changes(ByVal ParamArray pairs() As String) As Dictionary(Of String, String)
+        Dim result As New Dictionary(Of String, String)
+        For i = 0 To pairs.Length - 1 Step 2 : result(pairs(i)) = pairs(i + 1) : Next
+        Return result
+    End Function
+
     ' Posts the form back with the changes given, as btSave's click does, and returns the page it answers.
     Public Shared Function Save(ByVal url As String, ByVal html As String, ByVal changes As Dictionary(Of String, String)) As String
         Dim form = Fields(html)
